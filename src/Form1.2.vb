@@ -7,7 +7,7 @@ Partial Public Class Form1
     ''' Player that receives the playlist MelodiListesiniGuncelle builds from the file names in
     ''' DataGridView3.
     ''' </summary>
-    Dim Player2 As WMPLib.WindowsMediaPlayer
+    Dim Player2 As New WMPLib.WindowsMediaPlayer
     ''' <summary>
     ''' Index in DataGridView5 of the next bell still to ring today. SiradakiniBul sets it, and
     ''' leaves it at -1 when no bell time later than now is found.

@@ -1,14 +1,34 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private SecAnaRenk As Color
-    Private SecAltRenk As Color
-    Private Player As WMPLib.WindowsMediaPlayer
+    Private SecAnaRenk As Color = Color.YellowGreen
+    Private SecAltRenk As Color = Color.LightGreen
+    Private Player As New WMPLib.WindowsMediaPlayer
     Private Kontrol As Object
     Private MarsCaliyormu As Boolean
     Private isrecording As Boolean
     Private Calma_Durum As String
     Private Declare Function mciSendString Lib "winmm.dll" Alias "mciSendString" (ByVal command As String, ByVal buffer As String, ByVal bufferSize As Integer, ByVal hwndCallback As IntPtr) As Integer
+    Private Declare Unicode Function SendMessageW Lib "user32.dll" (ByVal hWnd As IntPtr, ByVal Msg As Integer, ByVal wParam As IntPtr, ByVal lParam As IntPtr) As IntPtr
+    Private Declare Function GetVolumeInformation Lib "kernel32.dll" Alias "GetVolumeInformationA" (ByVal lpRootPathName As String, ByVal lpVolumeNameBuffer As String, ByVal nVolumeNameSize As Integer, ByRef lpVolumeSerialNumber As Integer, ByVal lpMaximumComponentLength As IntPtr, ByVal lpFileSystemFlags As IntPtr, ByVal lpFileSystemNameBuffer As String, ByVal nFileSystemNameSize As Integer) As Integer
+    Private Const WM_APPCOMMAND As Integer = &H319
+    Private Const APPCOMMAND_VOLUME_MUTE As Integer = &H80000
+    Private Const APPCOMMAND_VOLUME_DOWN As Integer = &H90000
+    Private Const APPCOMMAND_VOLUME_UP As Integer = &HA0000
+    Private X, Y As Integer
+    Private NewPoint As Point
+    Private ZilCalmaSuresi, BeklemeSuresi As Integer
+    Private TeneffusZilimi As Boolean
+    Private Sayfa_Adresi As String = My.Settings.Sayfa_Adresi
+    Private Const Program_Adi As String = "zil"
+
+    Private ReadOnly Property HardDiskNo As String
+        Get
+            Dim SeriNo As Integer
+            GetVolumeInformation("C:\", Nothing, 0, SeriNo, IntPtr.Zero, IntPtr.Zero, Nothing, 0)
+            Return Hex(SeriNo)
+        End Get
+    End Property
 
     Friend WithEvents TrackBar1 As System.Windows.Forms.TrackBar
     Friend WithEvents TrackBar2 As System.Windows.Forms.TrackBar

@@ -42,10 +42,18 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\database.mdb")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Driver=SQLite3;Database=database.db")>  _
         Public ReadOnly Property databaseConnectionString() As String
             Get
                 Return CType(Me("databaseConnectionString"),String)
+            End Get
+        End Property
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://localhost:8000/lisans.html")>  _
+        Public ReadOnly Property Sayfa_Adresi() As String
+            Get
+                Return CType(Me("Sayfa_Adresi"),String)
             End Get
         End Property
     End Class
