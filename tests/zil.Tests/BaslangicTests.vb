@@ -51,8 +51,10 @@ Public Class BaslangicTests
                      BekleKadar(Function() Not f.Visible, 2000)
                      Assert.False(f.Visible)
                      Assert.True(f.ikon.Visible)
+                     Bekle(300)
                      f.ZilPrograminiGosterToolStripMenuItem.PerformClick()
-                     Assert.True(f.Visible)
+                     Bekle(300)
+                     Assert.True(f.Visible, "gosterilmedi")
                      Assert.False(f.ikon.Visible)
                      Yanitla(Dugme(DialogResult.No))
                      f.Close()
@@ -78,6 +80,17 @@ Public Class BaslangicTests
                      Tikla(f.Label21)
                      Assert.IsType(Of zil.Form5)(acilan(0))
                      Assert.IsType(Of zil.Form6)(acilan(1))
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Web_sekmesi_ve_site_baglantisi_hatasiz_calisir()
+        Calistir(Sub(f)
+                     f.TabControl1.SelectedTab = f.TabPage6
+                     Bekle(200)
+                     Tikla(f.Label1)
+                     Assert.Same(f.TabPage6, f.TabControl1.SelectedTab)
+                     Assert.Empty(Basliklar)
                  End Sub)
     End Sub
 End Class

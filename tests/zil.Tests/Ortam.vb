@@ -90,12 +90,15 @@ Module Ortam
     End Function
 
     ''' <summary>
-    ''' Disposes the forms without closing them, since closing Form1 ends the process.
+    ''' Disposes the forms without closing them, since closing Form1 ends the process, and the
+    ''' tray icon, which Mono leaves out of the form's components.
     ''' </summary>
     Sub Kapat()
         If Yoklayici IsNot Nothing Then Yoklayici.Stop()
-        For Each pencere As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-            pencere.Dispose()
+        Dim formlar = zil.My.MyProject.Forms
+        If formlar.m_Form1 IsNot Nothing Then formlar.m_Form1.ikon.Dispose()
+        For Each pencere As Form In {formlar.m_Form1, formlar.m_Form2, formlar.m_Form3}.Concat(Application.OpenForms.Cast(Of Form)()).ToArray()
+            If pencere IsNot Nothing Then pencere.Dispose()
         Next
         zil.My.MyProject.Forms.Form1 = Nothing
         zil.My.MyProject.Forms.Form2 = Nothing
