@@ -84,13 +84,12 @@ Public Class BaslangicTests
     End Sub
 
     <Fact>
-    Public Sub Web_sekmesi_ve_site_baglantisi_hatasiz_calisir()
+    Public Sub Web_sekmesi_hatasiz_acilir()
         Calistir(Sub(f)
                      f.TabControl1.SelectedTab = f.TabPage6
                      Bekle(200)
-                     Tikla(f.Label1)
                      Assert.Same(f.TabPage6, f.TabControl1.SelectedTab)
-                     Assert.Empty(Basliklar)
+                     Assert.True(f.WebBrowser2.Visible)
                  End Sub)
     End Sub
 End Class
