@@ -2,7 +2,7 @@ Public Class BaslangicTests
 
     <Fact>
     Public Sub Baslangic_ayarlari_sesleri_ve_siradaki_zili_yukler()
-        Dim saat As Date = TimeOfDay.AddMinutes(30)
+        Dim saat As Date = #11:59:59 PM#
         Calistir(Sub()
                      Dim sesler As New zil.databaseDataSetTableAdapters.SESTableAdapter
                      sesler.Insert("ZIL_A", "-", "a.mp3")

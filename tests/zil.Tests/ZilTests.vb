@@ -52,7 +52,7 @@ Public Class ZilTests
         Calistir(Sub()
                      File.WriteAllText("ZIL/c.mp3", "")
                      Call New zil.databaseDataSetTableAdapters.SESTableAdapter().Insert("MELODI", "-", "m.mp3")
-                     Call New zil.databaseDataSetTableAdapters.DERSTableAdapter().Insert(Bugun(), 1, saat.AddHours(-2), saat.AddHours(-1), saat, "a.mp3", "a.mp3", "c.mp3")
+                     Call New zil.databaseDataSetTableAdapters.DERSTableAdapter().Insert(Bugun(), 1, #12:00:00 AM#, #12:00:00 AM#, saat, "a.mp3", "a.mp3", "c.mp3")
                  End Sub,
                  Sub(f)
                      Hizlandir(f)
