@@ -19,6 +19,7 @@ Partial Public Class Form1
     Private NewPoint As Point
     Private ZilCalmaSuresi, BeklemeSuresi As Integer
     Private TeneffusZilimi As Boolean
+    Private Kapaniyor As Boolean
     Private Sayfa_Adresi As String = My.Settings.Sayfa_Adresi
     Private Const Program_Adi As String = "zil"
 
@@ -178,6 +179,7 @@ Partial Public Class Form1
         End If
         ikon.Visible = False
         ContextMenuStrip1.Close()
+        Kapaniyor = True
         Application.Exit()
         End
     End Sub
@@ -611,12 +613,15 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Handles the older Closing event. Yes closes the tray icon and exits the process the same way
-    ''' the tray menu does. No sets Cancel, so the form stays open.
+    ''' the tray menu does. No sets Cancel, so the form stays open. Once a Yes has set Kapaniyor, the
+    ''' Closing that Application.Exit raises again passes without asking.
     ''' </summary>
     Private Sub FormClosing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+        If Kapaniyor Then Exit Sub
         If MsgBox("          Zil Programiniz Tamamen Kapatilacak ve Hicbir Zil Calmayacaktir. Kapatma Islemini Onayliyor Musunuz?", MsgBoxStyle.YesNo, "Onay Alma") = MsgBoxResult.Yes Then
             ikon.Visible = False
             ContextMenuStrip1.Close()
+            Kapaniyor = True
             Application.Exit()
             End
             e.Cancel = False

@@ -165,13 +165,13 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Label22 holds the next bell time, and SiradakiZilSatirNo is the DataGridView5 row for it
-    ''' (column 0 time, 1 sound file, 2 balloon text). A match is by exact text, so Label22 must use
-    ''' the same format as TimeOfDay.
+    ''' (column 0 time, 1 sound file, 2 balloon text). A bell rings on the first tick at or after its
+    ''' time, compared as text, so Label22 must use the same fixed-width format as TimeOfDay.
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Label20.Text = TimeOfDay
 
-        If Label20.Text = Label22.Text Then
+        If SiradakiZilSatirNo <> -1 And Label20.Text >= Label22.Text Then
             ' While MarsCaliyormu is True the bell is not rung, but the code after this block
             ' still advances to the next row.
             If MarsCaliyormu = False Then

@@ -61,6 +61,11 @@ Public Class BaslangicTests
                      Assert.Equal({"Onay Alma"}, Basliklar)
                      Assert.False(f.IsDisposed)
                      Assert.True(f.Visible)
+                     f.GetType().GetField("Kapaniyor", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(f, True)
+                     Yanitla(Dugme(DialogResult.No))
+                     f.Close()
+                     Assert.Equal({"Onay Alma"}, Basliklar)
+                     Assert.True(f.IsDisposed)
                  End Sub)
     End Sub
 

@@ -33,6 +33,33 @@ Public Class ZilTests
     End Sub
 
     <Fact>
+    Public Sub Saniyesi_atlanan_zil_sonraki_tikta_calar_zil_kalmayinca_calmaz()
+        Dim saat As Date = TimeOfDay.AddSeconds(2)
+        Calistir(Sub()
+                     File.WriteAllText("ZIL/a.mp3", "")
+                     Call New zil.databaseDataSetTableAdapters.DERSTableAdapter().Insert(Bugun(), 1, saat, saat.AddHours(1), saat.AddHours(2), "a.mp3", "a.mp3", "a.mp3")
+                 End Sub,
+                 Sub(f)
+                     f.Timer1.Enabled = False
+                     BekleKadar(Function() TimeOfDay > saat)
+                     Hizlandir(f)
+                     f.Timer1.Enabled = True
+                     Dim zil As WMPLib.WindowsMediaPlayer = Oynatici(f, "Player")
+                     BekleKadar(Function() zil.playState = WMPLib.WMPPlayState.wmppsPlaying)
+                     Assert.Equal(WMPLib.WMPPlayState.wmppsPlaying, zil.playState)
+                     Assert.Equal(saat.AddHours(1).ToString("HH:mm:ss"), f.Label22.Text)
+                 End Sub)
+        Calistir(Sub() Call New zil.databaseDataSetTableAdapters.DERSTableAdapter().Insert(Bugun(), 1, #12:00:00 AM#, #12:00:00 AM#, #12:00:00 AM#, "a.mp3", "a.mp3", "a.mp3"),
+                 Sub(f)
+                     Hizlandir(f)
+                     Bekle(500)
+                     Assert.Equal("--:--:--", f.Label22.Text)
+                     Assert.NotEqual(WMPLib.WMPPlayState.wmppsPlaying, Oynatici(f, "Player").playState)
+                     Assert.Empty(Basliklar)
+                 End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Dosyasi_olmayan_zil_uyarir_ve_siradakine_gecer()
         Dim saat As Date = TimeOfDay.AddSeconds(2)
         Calistir(Sub() Call New zil.databaseDataSetTableAdapters.DERSTableAdapter().Insert(Bugun(), 1, saat, saat.AddHours(1), saat.AddHours(2), "yok.mp3", "a.mp3", "a.mp3"),
