@@ -314,9 +314,9 @@ Partial Public Class Form1
     ''' <summary>
     ''' Copies each ticked file in DataGridView2 into the MELODI folder under its own file name,
     ''' then records it in SES as MELODI and adds it to DataGridView3. Each row sits in its own Try,
-    ''' so a failed copy skips that row's insert and grid entry while the loop goes on. CopyFile
-    ''' without overwrite raises an error when the target name already exists, so such a file is
-    ''' left out.
+    ''' so a failed copy skips that row's insert and grid entry, and is reported, while the loop
+    ''' goes on. CopyFile without overwrite raises an error when the target name already exists, so
+    ''' such a file is left out.
     ''' </summary>
     Function melodilere_ekle()
         If Me.DataGridView2.Rows.Count = 0 Then
@@ -335,6 +335,7 @@ Partial Public Class Form1
                     Me.SESTableAdapter.Insert("MELODI", "-", DataGridView2.Rows(i).Cells(1).Value)
                     Me.DataGridView3.Rows.Add(New Object() {DataGridView2.Rows(i).Cells(1).Value})
                 Catch ex As Exception
+                    MsgBox(DataGridView2.Rows(i).Cells(1).Value & " Adli Dosya Eklenemedi. HATA DETAYLARI:" & vbCr & vbCr & ex.Message, 0, "Hata Olustu")
                 End Try
             End If
         Next
@@ -344,7 +345,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Imports ticked files into the ZIL folder, renaming any that would clash. tur "a", "b" or "c"
     ''' selects ZIL_A, ZIL_B or ZIL_C together with DataGridView4, 7 or 8. Any other character
-    ''' copies the file but records it nowhere.
+    ''' copies the file but records it nowhere. A row whose copy or insert fails is reported.
     ''' </summary>
     Function zillere_ekle(ByVal tur As Char)
         If Me.DataGridView2.Rows.Count = 0 Then
@@ -392,6 +393,7 @@ Partial Public Class Form1
                         Me.DataGridView8.Rows.Add(New Object() {ismi})
                     End If
                 Catch ex As Exception
+                    MsgBox(DataGridView2.Rows(i).Cells(1).Value & " Adli Dosya Eklenemedi. HATA DETAYLARI:" & vbCr & vbCr & ex.Message, 0, "Hata Olustu")
                 End Try
             End If
         Next

@@ -485,8 +485,9 @@ Partial Public Class Form1
             ' Double quotes are removed because the save path is wrapped in quotes inside the MCI
             ' command string. An entry of sabah"1 becomes sabah1, saved as ANONS/sabah1.wav.
             dosya = Replace(dosya, """", "")
-            ' Only a name with non-blank characters leads to saving and closing the device and
-            ' registering the file. With a blank name, none of these steps happen.
+            ' Only a name with non-blank characters leads to saving the recording and registering
+            ' the file. With a blank name the device is closed without saving, so the next
+            ' recording can open recsound again.
             If Len(Trim(dosya)) > 0 Then
                 Call mciSendString("save recsound """ + My.Computer.FileSystem.CurrentDirectory + "/ANONS/" + dosya + ".wav""", "", 0, Nothing)
                 Call mciSendString("close recsound ", "", 0, Nothing)
@@ -494,6 +495,8 @@ Partial Public Class Form1
                 ' grid text directly as the file name inside the ANONS folder.
                 SESTableAdapter.Insert("ANONS", "-", dosya + ".wav")
                 DataGridView6.Rows.Add(dosya + ".wav")
+            Else
+                Call mciSendString("close recsound ", "", 0, Nothing)
             End If
         End If
     End Sub

@@ -296,12 +296,15 @@ Partial Public Class Form1
 
             ' After a break bell with CheckBox12 ticked and a non-empty playlist, control passes
             ' to Timer5, which resumes music after NumericUpDown3 ticks; sound is left unmuted for
-            ' it.
+            ' it. With an empty playlist, sound is muted and Timer2 stops as after any other bell.
             If TeneffusZilimi = True And CheckBox12.Checked = True Then
                 If Player2.currentPlaylist.count > 0 Then
                     Timer2.Enabled = False
                     BeklemeSuresi = 0
                     Timer5.Enabled = True
+                Else
+                    SesKapat()
+                    Timer2.Enabled = False
                 End If
             Else
                 SesKapat()

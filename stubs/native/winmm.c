@@ -1,6 +1,7 @@
 /* Stand-in for winmm.dll's mciSendString, for the recorder commands that Form1 sends
    (open new Type waveaudio Alias ..., record, pause, save "PATH", close): there is no
-   microphone, so save writes a WAV file of silence as long as the recording ran. */
+   microphone, so save writes a WAV file of silence as long as the recording ran. As in MCI,
+   open refuses an alias that is already open until it is closed. */
 #include <stdio.h>
 #include <stdint.h>
 #include <string.h>
@@ -10,6 +11,7 @@
 #define ORNEK_HIZI 8000
 
 static double baslangic = -1, sure = 0;
+static int acik = 0;
 
 static double simdi(void)
 {
@@ -40,7 +42,10 @@ int mciSendString(const char *komut, char *tampon, int boyut, void *pencere)
     char yol[4096];
     fprintf(stderr, "winmm: %s\n", komut);
     if (strncasecmp(komut, "open ", 5) == 0) {
-        baslangic = -1; sure = 0;
+        if (acik) return 289; /* MCIERR_DUPLICATE_ALIAS */
+        acik = 1; baslangic = -1; sure = 0;
+    } else if (strncasecmp(komut, "close ", 6) == 0) {
+        acik = 0;
     } else if (strncasecmp(komut, "record ", 7) == 0) {
         baslangic = simdi();
     } else if (strncasecmp(komut, "pause ", 6) == 0 || strncasecmp(komut, "stop ", 5) == 0) {

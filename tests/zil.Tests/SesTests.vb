@@ -137,16 +137,24 @@ Public Class SesTests
                      Assert.Equal("sabah.wav", f.DataGridView6.Rows(0).Cells(0).Value)
 
                      Tikla(f.PictureBox24)
+                     Bekle(2000)
                      Yanitla(Yaz(""))
                      Tikla(f.PictureBox24)
                      Assert.Equal({"sabah.wav"}, Directory.GetFiles("ANONS").Select(Function(d) Path.GetFileName(d)).ToArray())
                      Assert.Equal(1, f.DataGridView6.Rows.Count)
 
+                     ' The unnamed recording's device is closed, so the next one starts afresh.
+                     Tikla(f.PictureBox24)
+                     Bekle(1000)
+                     Yanitla(Yaz("aksam"))
+                     Tikla(f.PictureBox24)
+                     Assert.InRange(New FileInfo("ANONS/aksam.wav").Length, 44 + 8000, 44 + 8000 * 2)
+
                      Yanitla(Dugme(DialogResult.Yes))
                      Tikla(f.PictureBox25)
-                     Assert.Empty(Sesler("ANONS"))
+                     Assert.Equal({"aksam.wav"}, Sesler("ANONS"))
                      Assert.False(File.Exists("ANONS/sabah.wav"))
-                     Assert.Equal(0, f.DataGridView6.Rows.Count)
+                     Assert.Equal(1, f.DataGridView6.Rows.Count)
                  End Sub)
     End Sub
 
