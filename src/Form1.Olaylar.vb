@@ -156,7 +156,7 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Reverses MainFrm_Resize by showing the form again and taking the tray icon away. The tray
+    ''' Reverses Form1_Resize by showing the form again and taking the tray icon away. The tray
     ''' menu item below does the same.
     ''' </summary>
     Private Sub ikon_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ikon.DoubleClick
@@ -619,7 +619,7 @@ Partial Public Class Form1
     ''' the tray menu does. No sets Cancel, so the form stays open. Once a Yes has set Kapaniyor, the
     ''' Closing that Application.Exit raises again passes without asking.
     ''' </summary>
-    Private Sub FormClosing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+    Private Sub Form1_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         If Kapaniyor Then Exit Sub
         If MsgBox("          Zil Programiniz Tamamen Kapatilacak ve Hicbir Zil Calmayacaktir. Kapatma Islemini Onayliyor Musunuz?", MsgBoxStyle.YesNo, "Onay Alma") = MsgBoxResult.Yes Then
             ikon.Visible = False
@@ -638,7 +638,7 @@ Partial Public Class Form1
     ''' so a later Show brings the form back at its normal size, and the tray icon becomes the way
     ''' back in.
     ''' </summary>
-    Private Sub MainFrm_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Resize
+    Private Sub Form1_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Resize
         If Me.WindowState = FormWindowState.Minimized Then
             Me.WindowState = FormWindowState.Normal
             Me.Hide()
@@ -646,15 +646,11 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Label24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-
-    End Sub
-
     ''' <summary>
     ''' Form5 and Form6, opened by Label21 below, are shown modally, so the main form waits until
     ''' they close.
     ''' </summary>
-    Private Sub Label24_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label24.Click
+    Private Sub Label24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label24.Click
         Form5.ShowDialog()
     End Sub
 

@@ -82,15 +82,15 @@ Public Class Form2
 
     Public Function Kaydet()
 
-        Dim Sinif As String = ComboBox4.Text
-        Dim Mudur_Yardimcisi As String = ComboBox5.Text
-        Dim Ogretmen As String = ComboBox6.Text
+        Dim OgrenciGirisZili As String = ComboBox4.Text
+        Dim OgretmenGirisZili As String = ComboBox5.Text
+        Dim TeneffusZili As String = ComboBox6.Text
 
-        Dim Deger As String
+        Dim Gun As String
         Dim DersSayisi As Integer
         Dim Teneffus As Integer
 
-        Dim SaatTeneffus As Date
+        Dim SaatOgretmenGiris As Date
         Dim SaatBitis As Date
         Dim DersaBaslangic As Date
 
@@ -101,25 +101,25 @@ Public Class Form2
         End If
 
         For i As Integer = BaslangicGunuIndex To BitisGunuIndex
-            Deger = Gunler(i)
+            Gun = Gunler(i)
             DersSayisi = NumericUpDown1.Value + NumericUpDown3.Value
 
             ' The time is parsed again from the picker text for every day, so each day restarts at
             ' the same clock time.
             DersaBaslangic = DateTimePicker1.Text
-            SaatTeneffus = DersaBaslangic.AddMinutes(NumericUpDown4.Value)
-            SaatBitis = SaatTeneffus.AddMinutes(NumericUpDown5.Value)
+            SaatOgretmenGiris = DersaBaslangic.AddMinutes(NumericUpDown4.Value)
+            SaatBitis = SaatOgretmenGiris.AddMinutes(NumericUpDown5.Value)
 
             For j As Integer = 1 To DersSayisi
                 ' Example: start 08:30, NumericUpDown4 at 10 and a 40-minute lesson give 08:30,
                 ' 08:40 and 09:20; with a 10-minute break all three move by 50, so lesson 2 gives
                 ' 09:20, 09:30 and 10:10.
-                DERSTableAdapter.Insert(Deger, j, DersaBaslangic, SaatTeneffus, SaatBitis, Sinif, Mudur_Yardimcisi, Ogretmen)
+                DERSTableAdapter.Insert(Gun, j, DersaBaslangic, SaatOgretmenGiris, SaatBitis, OgrenciGirisZili, OgretmenGirisZili, TeneffusZili)
                 Try
                     Teneffus = NumericUpDown5.Value + TeneffusSureleri(j - 1)
 
                     DersaBaslangic = DersaBaslangic.AddMinutes(Teneffus)
-                    SaatTeneffus = SaatTeneffus.AddMinutes(Teneffus)
+                    SaatOgretmenGiris = SaatOgretmenGiris.AddMinutes(Teneffus)
                     SaatBitis = SaatBitis.AddMinutes(Teneffus)
                 Catch ex As Exception
 
