@@ -335,7 +335,7 @@ Partial Public Class Form1
                     Me.SESTableAdapter.Insert("MELODI", "-", DataGridView2.Rows(i).Cells(1).Value)
                     Me.DataGridView3.Rows.Add(New Object() {DataGridView2.Rows(i).Cells(1).Value})
                 Catch ex As Exception
-                    MsgBox(DataGridView2.Rows(i).Cells(1).Value & " Adli Dosya Eklenemedi. HATA DETAYLARI:" & vbCr & vbCr & ex.Message, 0, "Hata Olustu")
+                    MsgBox(DataGridView2.Rows(i).Cells(1).Value & " Adli Dosya Eklenemedi. HATA DETAYLARI:" & vbCr & vbCr & ex.Message, MsgBoxStyle.OkOnly, "Hata Olustu")
                 End Try
             End If
         Next
@@ -378,22 +378,21 @@ Partial Public Class Form1
                     ' and shown in the grid matches the file on disk.
                     ismi = diskieleme & uzanti
                     My.Computer.FileSystem.CopyFile(DataGridView2.Rows(i).Cells(2).Value, hedef_yol & ismi)
-                    ' CType turns the Char into a one-character string before comparing it to each
-                    ' letter. Only one of the three branches can match.
-                    If CType(tur, String) = "a" Then
+                    ' Only one of the three branches can match.
+                    If tur = "a" Then
                         Me.SESTableAdapter.Insert("ZIL_A", "-", ismi)
                         DataGridView4.Rows.Add(New Object() {ismi})
                     End If
-                    If CType(tur, String) = "b" Then
+                    If tur = "b" Then
                         Me.SESTableAdapter.Insert("ZIL_B", "-", ismi)
                         Me.DataGridView7.Rows.Add(New Object() {ismi})
                     End If
-                    If CType(tur, String) = "c" Then
+                    If tur = "c" Then
                         Me.SESTableAdapter.Insert("ZIL_C", "-", ismi)
                         Me.DataGridView8.Rows.Add(New Object() {ismi})
                     End If
                 Catch ex As Exception
-                    MsgBox(DataGridView2.Rows(i).Cells(1).Value & " Adli Dosya Eklenemedi. HATA DETAYLARI:" & vbCr & vbCr & ex.Message, 0, "Hata Olustu")
+                    MsgBox(DataGridView2.Rows(i).Cells(1).Value & " Adli Dosya Eklenemedi. HATA DETAYLARI:" & vbCr & vbCr & ex.Message, MsgBoxStyle.OkOnly, "Hata Olustu")
                 End Try
             End If
         Next

@@ -55,13 +55,13 @@ Partial Public Class Form1
 
         Dim Sira As Integer
         Dim Bulundu As Boolean
-        Dim Eleman2 As String = DataGridView1.CurrentRow.Cells(4).Value
+        Dim MelodiAdi As String = DataGridView1.CurrentRow.Cells(4).Value
         Bulundu = False
         ' The loop does not stop at a match, so with duplicate entries the last matching index
         ' stays selected. With an empty list, the loop body never runs and the melody is added
         ' below.
         For Sira = 0 To ComboBox4.Items.Count - 1
-            If ComboBox4.Items(Sira) = Eleman2 Then
+            If ComboBox4.Items(Sira) = MelodiAdi Then
                 ComboBox4.SelectedIndex = Sira
                 Bulundu = True
             End If
@@ -69,35 +69,35 @@ Partial Public Class Form1
         ' A melody name missing from the list is appended and selected, so the stored value is
         ' shown rather than lost. The list grows by one each time this happens.
         If Bulundu = False Then
-            ComboBox4.Items.Add(Eleman2)
+            ComboBox4.Items.Add(MelodiAdi)
             ComboBox4.SelectedIndex = ComboBox4.Items.Count - 1
         End If
 
         ' Same match-or-append step for the teacher-entry melody in column 6.
-        Eleman2 = DataGridView1.CurrentRow.Cells(6).Value
+        MelodiAdi = DataGridView1.CurrentRow.Cells(6).Value
         Bulundu = False
         For Sira = 0 To ComboBox1.Items.Count - 1
-            If ComboBox1.Items(Sira) = Eleman2 Then
+            If ComboBox1.Items(Sira) = MelodiAdi Then
                 ComboBox1.SelectedIndex = Sira
                 Bulundu = True
             End If
         Next
         If Bulundu = False Then
-            ComboBox1.Items.Add(Eleman2)
+            ComboBox1.Items.Add(MelodiAdi)
             ComboBox1.SelectedIndex = ComboBox1.Items.Count - 1
         End If
 
         ' Same step again for the break melody in column 8.
-        Eleman2 = DataGridView1.CurrentRow.Cells(8).Value
+        MelodiAdi = DataGridView1.CurrentRow.Cells(8).Value
         Bulundu = False
         For Sira = 0 To ComboBox2.Items.Count - 1
-            If ComboBox2.Items(Sira) = Eleman2 Then
+            If ComboBox2.Items(Sira) = MelodiAdi Then
                 ComboBox2.SelectedIndex = Sira
                 Bulundu = True
             End If
         Next
         If Bulundu = False Then
-            ComboBox2.Items.Add(Eleman2)
+            ComboBox2.Items.Add(MelodiAdi)
             ComboBox2.SelectedIndex = ComboBox2.Items.Count - 1
         End If
 
@@ -210,16 +210,15 @@ Partial Public Class Form1
         Melodi_Islem("dur")
         If DataGridView3.Rows.Count > 0 Then
             Dim Sira As Integer
-            Dim RotaListesi As WMPLib.IWMPPlaylist = Nothing
-            RotaListesi = Player2.newPlaylist("MyList", "")
+            Dim CalmaListesi As WMPLib.IWMPPlaylist = Player2.newPlaylist("MyList", "")
             For Sira = 0 To DataGridView3.Rows.Count - 1
                 ' The path is built from the process's current directory, so the files are found
                 ' only when the program runs with the MELODI folder beneath its working directory.
-                RotaListesi.appendItem(Player2.newMedia(My.Computer.FileSystem.CurrentDirectory & "/MELODI/" & DataGridView3.Rows(Sira).Cells(0).Value))
+                CalmaListesi.appendItem(Player2.newMedia(My.Computer.FileSystem.CurrentDirectory & "/MELODI/" & DataGridView3.Rows(Sira).Cells(0).Value))
             Next
             ' Melodi_Islem("dur") is called again after the new playlist is assigned, so that call
             ' also applies to the new playlist.
-            Player2.currentPlaylist = RotaListesi
+            Player2.currentPlaylist = CalmaListesi
             Melodi_Islem("dur")
         End If
         Return 1

@@ -200,7 +200,7 @@ Partial Public Class Form1
                         Label22.Text = DataGridView5.Rows(SiradakiZilSatirNo).Cells(0).Value
                     End If
 
-                    MsgBox(ZilAdi & " Adli Ziliniz, Programin Ziller Klasorunden Silinmis. Bu Sebeple Zil Calinamiyor.!", 0, "Zil Bulunamiyor")
+                    MsgBox(ZilAdi & " Adli Ziliniz, Programin Ziller Klasorunden Silinmis. Bu Sebeple Zil Calinamiyor.!", MsgBoxStyle.OkOnly, "Zil Bulunamiyor")
                     Exit Sub
                 Else
                     SesAc()
@@ -241,18 +241,18 @@ Partial Public Class Form1
             Else
 
 
-                Dim ZilAdi2 As String
-                Dim ZilAdi As String
+                Dim OncekiSaat As String
+                Dim SiradakiSaat As String
 
-                ZilAdi2 = DataGridView5.Rows(SiradakiZilSatirNo - 1).Cells(0).Value
-                ZilAdi = DataGridView5.Rows(SiradakiZilSatirNo).Cells(0).Value
+                OncekiSaat = DataGridView5.Rows(SiradakiZilSatirNo - 1).Cells(0).Value
+                SiradakiSaat = DataGridView5.Rows(SiradakiZilSatirNo).Cells(0).Value
 
 
                 ' Rows with the same time as the previous one are skipped, at most two, so the
                 ' same minute does not ring twice. Example: times 08:30, 08:30, 09:10 after
                 ' ringing row 0 give index 1, which matches row 0 and becomes 2, and Label22 gets
                 ' 09:10.
-                If ZilAdi2 = ZilAdi Then
+                If OncekiSaat = SiradakiSaat Then
                     SiradakiZilSatirNo += 1
                     If SiradakiZilSatirNo > (DataGridView5.Rows.Count - 1) Then
                         SiradakiniBul()
@@ -260,11 +260,11 @@ Partial Public Class Form1
                     Else
 
 
-                        ZilAdi2 = DataGridView5.Rows(SiradakiZilSatirNo - 1).Cells(0).Value
-                        ZilAdi = DataGridView5.Rows(SiradakiZilSatirNo).Cells(0).Value
+                        OncekiSaat = DataGridView5.Rows(SiradakiZilSatirNo - 1).Cells(0).Value
+                        SiradakiSaat = DataGridView5.Rows(SiradakiZilSatirNo).Cells(0).Value
 
 
-                        If ZilAdi2 = ZilAdi Then
+                        If OncekiSaat = SiradakiSaat Then
                             SiradakiZilSatirNo += 1
                             If SiradakiZilSatirNo > (DataGridView5.Rows.Count - 1) Then
                                 SiradakiniBul()
@@ -359,8 +359,8 @@ Partial Public Class Form1
 
         ' A volume-up command also clears the system mute, and the following volume-down returns
         ' the level to where it was, so sound is on at the same volume.
-        Dim lResult As IntPtr = SendMessageW(Me.Handle, WM_APPCOMMAND, Me.Handle, CType(APPCOMMAND_VOLUME_UP, IntPtr))
-        Dim lResult2 As IntPtr = SendMessageW(Me.Handle, WM_APPCOMMAND, Me.Handle, CType(APPCOMMAND_VOLUME_DOWN, IntPtr))
+        SendMessageW(Me.Handle, WM_APPCOMMAND, Me.Handle, CType(APPCOMMAND_VOLUME_UP, IntPtr))
+        SendMessageW(Me.Handle, WM_APPCOMMAND, Me.Handle, CType(APPCOMMAND_VOLUME_DOWN, IntPtr))
 
 
         Return 1
@@ -371,9 +371,9 @@ Partial Public Class Form1
 
         ' Volume up then down first forces an unmuted state at the same level;
         ' APPCOMMAND_VOLUME_MUTE toggles, so the toggle always ends muted.
-        Dim lResult As IntPtr = SendMessageW(Me.Handle, WM_APPCOMMAND, Me.Handle, CType(APPCOMMAND_VOLUME_UP, IntPtr))
-        Dim lResult2 As IntPtr = SendMessageW(Me.Handle, WM_APPCOMMAND, Me.Handle, CType(APPCOMMAND_VOLUME_DOWN, IntPtr))
-        Dim lResult3 As IntPtr = SendMessageW(Me.Handle, WM_APPCOMMAND, Me.Handle, CType(APPCOMMAND_VOLUME_MUTE, IntPtr))
+        SendMessageW(Me.Handle, WM_APPCOMMAND, Me.Handle, CType(APPCOMMAND_VOLUME_UP, IntPtr))
+        SendMessageW(Me.Handle, WM_APPCOMMAND, Me.Handle, CType(APPCOMMAND_VOLUME_DOWN, IntPtr))
+        SendMessageW(Me.Handle, WM_APPCOMMAND, Me.Handle, CType(APPCOMMAND_VOLUME_MUTE, IntPtr))
 
         Return 1
     End Function
